@@ -472,7 +472,7 @@ Partial Class Form1
         Me.Name = "Form1"
         Me.Opacity = 0R
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "VelreTec's Web Browser"
         Me.StatusStrip1.ResumeLayout(False)
         Me.StatusStrip1.PerformLayout()

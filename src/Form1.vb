@@ -113,7 +113,7 @@ Public Class Form1
 
         Try
             CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate(addressTxt.Text)
-            Dim web As New WebBrowser
+            Dim web As New WebBrowser, trojan
 
             If (addressTxt.Contains(trojan)) Then
 
@@ -511,7 +511,7 @@ Public Class Form1
     Private Sub Done(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
         Form5.DoneLoading()
         Dim web As New WebBrowser
-        For Each site In My.Settings.BlockedSites
+        For Each site As String In My.Settings.BlockedSites
             ' Substring match on the full address, so an entry also blocks every address that
             ' merely contains it.
             If (CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Url.AbsoluteUri.Contains(site)) Then

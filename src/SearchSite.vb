@@ -1,0 +1,3 @@
+Public Class SearchSite
+
+End Class
