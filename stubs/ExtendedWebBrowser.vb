@@ -1,7 +1,6 @@
 ' Stand-in for the ExtendedWebBrowser control and the browser engine under it, which no registry serves and
 ' which has no engine on these machines. It fetches http, https and file addresses with System.Net and shows
 ' the document's text plainly in a read-only box; it renders nothing.
-Imports System.Collections.Generic
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.IO
@@ -126,7 +125,7 @@ Namespace EWebBrowser
                 index = current + 1
             End If
             current = index
-            Uri.TryCreate(address, UriKind.Absolute, Url)
+            If Not Uri.TryCreate(address, UriKind.Absolute, Url) Then Url = New Uri("about:blank")
             box.Text = text
             DocumentTitle = Regex.Match(text, "<title>(.*?)</title>", RegexOptions.IgnoreCase Or RegexOptions.Singleline).Groups(1).Value.Trim()
             RaiseEvent DocumentCompleted(Me, New WebBrowserDocumentCompletedEventArgs(Url))

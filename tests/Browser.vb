@@ -87,6 +87,11 @@ Friend Module Browser
         WaitFor(Function() Engine(browser).Url IsNot Nothing AndAlso Engine(browser).Url.ToString() = address AndAlso browser.TL1.Text = "Done")
     End Sub
 
+    ' Raises an event of a control as its user would, through the control's protected On method.
+    Public Sub Raise(control As Object, method As String, e As EventArgs)
+        control.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(control, {e})
+    End Sub
+
     ' Lets the program's events run until the condition holds.
     Public Sub WaitFor(condition As Func(Of Boolean))
         Dim limit = Date.Now.AddSeconds(10)

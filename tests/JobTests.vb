@@ -31,6 +31,9 @@ Public Class JobTests
                 Assert.Equal("Second Page", browser.TabControl1.SelectedTab.Text)
                 Assert.Equal(Site & "two", browser.addressTxt.Text)
                 Assert.Equal("VelreTec's Web Browser (" & Site & "two)", browser.Text)
+                browser.addressTxt.Text = Site
+                Raise(browser.addressTxt, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+                WaitFor(Function() browser.TabControl1.SelectedTab.Text = "Home")
             End Sub)
     End Sub
 
@@ -84,8 +87,11 @@ Public Class JobTests
     Public Sub SearchLoadsTheEnginesAddressWithTheWords()
         Run(Sub()
                 Dim browser = FirstStart()
+                Raise(browser.TextBox1, "OnClick", EventArgs.Empty)
+                Assert.Equal("", browser.TextBox1.Text)
                 browser.TextBox1.Text = "cats"
-                browser.Button9.PerformClick()
+                Raise(browser.TextBox1, "OnClick", EventArgs.Empty)
+                Raise(browser.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                 WaitFor(Function() browser.TL1.Text = "Done" AndAlso browser.addressTxt.Text <> Site)
                 Assert.Equal("http://www.google.com/search?hl=en&q=cats&btnG=Google+Search", browser.addressTxt.Text)
             End Sub)
@@ -132,9 +138,14 @@ Public Class JobTests
                 Assert.Equal(2, browser.TabControl1.TabPages.Count)
                 Assert.Equal(1, browser.TabControl1.SelectedIndex)
                 WaitFor(Function() browser.addressTxt.Text = "about:blank")
+                browser.TabControl1.SelectedIndex = 0
+                Raise(browser.TabControl1, "OnClick", EventArgs.Empty)
+                Assert.Equal(Site, browser.addressTxt.Text)
+                Assert.Equal("VelreTec's Web Browser (" & Site & ")", browser.Text)
                 browser.Button7.PerformClick()
                 Assert.Equal(1, browser.TabControl1.TabPages.Count)
-                Assert.Equal(Site, browser.addressTxt.Text)
+                Assert.Equal("about:blank", browser.addressTxt.Text)
+                Assert.Equal("0", Forms.SearchSite.TextBox5.Text)
                 browser.Button7.PerformClick()
                 Assert.Equal(1, browser.TabControl1.TabPages.Count)
             End Sub)
@@ -146,7 +157,7 @@ Public Class JobTests
                 Dim browser = FirstStart()
                 Page("/two", "Second Page")
                 Dim request As New WebBrowserNewWindowExtendedEventArgs(Site & "two")
-                GetType(ExtendedWebBrowser).GetMethod("OnNewWindowExtended", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Engine(browser), {request})
+                Raise(Engine(browser), "OnNewWindowExtended", request)
                 Assert.True(request.Cancel)
                 Assert.Equal(2, browser.TabControl1.TabPages.Count)
                 WaitFor(Function() browser.TabControl1.SelectedTab.Text = "Second Page")
