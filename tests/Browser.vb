@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Net
 Imports System.Text
 Imports System.Threading
@@ -10,7 +9,6 @@ Friend Module Browser
     Public Const Site As String = "http://localhost/"
     ' The pages the test server holds, by path; any other path answers 404.
     Public ReadOnly Pages As New Dictionary(Of String, Byte())
-    Public Requests As Integer
     Private ui As Control
     Private server As HttpListener
 
@@ -109,7 +107,6 @@ Friend Module Browser
         Dim serve As New Thread(Sub()
                                     Do
                                         Dim context = server.GetContext()
-                                        Interlocked.Increment(Requests)
                                         Dim body As Byte() = Nothing
                                         SyncLock Pages
                                             Pages.TryGetValue(context.Request.Url.AbsolutePath, body)

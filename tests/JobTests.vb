@@ -271,9 +271,11 @@ Public Class JobTests
                 Dim browser = FirstStart()
                 browser.Button6.PerformClick()
                 browser.Close()
-                Assert.True(Forms.Tabs.Visible)
+                Dim tabs = Forms.Tabs
+                Assert.True(tabs.Visible)
                 Assert.Equal("1", Forms.SearchSite.TextBox5.Text)
-                Forms.Tabs.Button2.PerformClick()
+                tabs.Button2.PerformClick()
+                Assert.True(tabs.IsDisposed)
                 Assert.False(browser.IsDisposed)
                 Assert.True(browser.Visible)
                 Assert.Equal(2, browser.TabControl1.TabPages.Count)
