@@ -1,7 +1,8 @@
 Public Class BAdd
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
-        If TextBox1.Text.StartsWith("http://") Or
+        If TextBox1.Text.StartsWith("http://", StringComparison.OrdinalIgnoreCase) Or
+    TextBox1.Text.StartsWith("https://", StringComparison.OrdinalIgnoreCase) Or
     TextBox1.Text.StartsWith("http://www.") Or
     TextBox1.Text.StartsWith("www.") Or
     TextBox1.Text.StartsWith("/") Then

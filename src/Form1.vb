@@ -232,9 +232,6 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Runs before the first tab is added. The zoom handler's call meets no selected tab and is
-        ' absorbed by its Try, and the stored ZoomInteger is written back with the same value.
-        ZoomInt()
         Dim te As New ExtendedWebBrowser
         ' SearchSite's text boxes hold state used across this form. TextBox1 is the engine name,
         ' TextBox3 and TextBox4 are window flags, TextBox5 is the close flag, and HOME is the
@@ -328,14 +325,17 @@ Public Class Form1
         te.Dock = DockStyle.Fill
         TabControl1.SelectedTab.Controls.Add(te)
 
-        ' Every tab's browser must get these three handlers. Done and Loading read the selected
-        ' tab rather than sender, so the visible tab's UI is what they update.
+        ' Every tab's browser must get these three handlers. Done and Loading update the selected
+        ' tab's UI, while Done blocks and records the page of the browser that sent it.
         AddHandler te.NavigatingExtended, AddressOf Loading
         AddHandler te.DocumentCompleted, AddressOf Done
         AddHandler te.NewWindowExtended, AddressOf NewWind
         int += 1
 
         CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate(SearchSite.HOME.Text)
+        ' Runs once the first tab exists, so the saved zoom is applied to it; the stored
+        ' ZoomInteger is written back with the same value.
+        ZoomInt()
 
 
         If loadFavoritesOnLoad = True Then
@@ -398,7 +398,9 @@ Public Class Form1
             If TabControl1.TabPages.Count <> 1 Then
                 SearchSite.TextBox5.Text = "1"
                 CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Stop()
+                Dim closed As TabPage = TabControl1.SelectedTab
                 TabControl1.TabPages.RemoveAt(TabControl1.SelectedIndex)
+                closed.Dispose()
                 ' After a removal the last tab is selected, not the neighbour of the closed one.
                 TabControl1.SelectTab(TabControl1.TabPages.Count - 1)
                 addressTxt.Text = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Url.ToString()
@@ -423,15 +425,16 @@ Public Class Form1
                 Dim request As WebRequest = Net.WebRequest.Create(faviconurl)
 
                 ' GetResponse blocks the UI thread until the icon server answers or times out.
-                Dim response As HttpWebResponse = request.GetResponse()
+                Using response As HttpWebResponse = request.GetResponse()
 
-                Dim responseStream As Stream = response.GetResponseStream()
+                    Dim responseStream As Stream = response.GetResponseStream()
 
-                Dim faviconimage As Image = Bitmap.FromStream(responseStream)
+                    Dim faviconimage As Image = Bitmap.FromStream(responseStream)
 
-                PictureBox1.Image = faviconimage
-                PictureBox2.Visible = False
-                PictureBox1.Visible = True
+                    PictureBox1.Image = faviconimage
+                    PictureBox2.Visible = False
+                    PictureBox1.Visible = True
+                End Using
 
             End If
 
@@ -480,22 +483,23 @@ Public Class Form1
             CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate(e.Url)
 
             Dim uri As Uri
-            uri = New Uri(addressTxt.Text)
+            uri = New Uri(e.Url)
 
             If uri.HostNameType = UriHostNameType.Dns Then
                 Dim faviconurl As String = "http://" + uri.Host + "/favicon.ico"
 
                 Dim request As WebRequest = Net.WebRequest.Create(faviconurl)
 
-                Dim response As HttpWebResponse = request.GetResponse()
+                Using response As HttpWebResponse = request.GetResponse()
 
-                Dim responseStream As Stream = response.GetResponseStream()
+                    Dim responseStream As Stream = response.GetResponseStream()
 
-                Dim faviconimage As Image = Bitmap.FromStream(responseStream)
+                    Dim faviconimage As Image = Bitmap.FromStream(responseStream)
 
-                PictureBox1.Image = faviconimage
-                PictureBox2.Visible = False
-                PictureBox1.Visible = True
+                    PictureBox1.Image = faviconimage
+                    PictureBox2.Visible = False
+                    PictureBox1.Visible = True
+                End Using
             End If
 
 
@@ -514,11 +518,11 @@ Public Class Form1
         For Each site As String In My.Settings.BlockedSites
             ' Substring match on the full address, so an entry also blocks every address that
             ' merely contains it.
-            If (CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Url.AbsoluteUri.Contains(site)) Then
+            If (CType(sender, ExtendedWebBrowser).Url.AbsoluteUri.Contains(site)) Then
 
                 ' Replaces the page with the blocked-page resource and leaves before history is
                 ' recorded.
-                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).DocumentText = My.Resources.Blocked
+                CType(sender, ExtendedWebBrowser).DocumentText = My.Resources.Blocked
 
 
                 Exit Sub
@@ -541,9 +545,9 @@ Public Class Form1
 
             Me.Text = "VelreTec's Web Browser" & " (" & CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Url.ToString() & ")"
 
-            Form2.ListBox1.Items.Add(CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Url)
+            Form2.ListBox1.Items.Add(e.Url)
 
-            My.Settings.History.Add(addressTxt.Text)
+            My.Settings.History.Add(e.Url.ToString)
 
             Dim uri As Uri
             uri = New Uri(addressTxt.Text)
@@ -553,15 +557,16 @@ Public Class Form1
 
                 Dim request As WebRequest = Net.WebRequest.Create(faviconurl)
 
-                Dim response As HttpWebResponse = request.GetResponse()
+                Using response As HttpWebResponse = request.GetResponse()
 
-                Dim responseStream As Stream = response.GetResponseStream()
+                    Dim responseStream As Stream = response.GetResponseStream()
 
-                Dim faviconimage As Image = Bitmap.FromStream(responseStream)
+                    Dim faviconimage As Image = Bitmap.FromStream(responseStream)
 
-                PictureBox1.Image = faviconimage
-                PictureBox2.Visible = False
-                PictureBox1.Visible = True
+                    PictureBox1.Image = faviconimage
+                    PictureBox2.Visible = False
+                    PictureBox1.Visible = True
+                End Using
             End If
 
         Catch ex As Exception
@@ -595,7 +600,7 @@ Public Class Form1
 
                 Form6.Label1.Text = e.Url.ToString
                 Form6.SaveFileDialog1.Filter = file.ToString + " files|" + file.ToString
-                My.Settings.CurrentFile.Replace(My.Settings.CurrentFile, file.ToString)
+                My.Settings.CurrentFile = file.ToString
 
             End If
 
@@ -623,15 +628,16 @@ Public Class Form1
 
                 Dim request As WebRequest = Net.WebRequest.Create(faviconurl)
 
-                Dim response As HttpWebResponse = request.GetResponse()
+                Using response As HttpWebResponse = request.GetResponse()
 
-                Dim responseStream As Stream = response.GetResponseStream()
+                    Dim responseStream As Stream = response.GetResponseStream()
 
-                Dim faviconimage As Image = Bitmap.FromStream(responseStream)
+                    Dim faviconimage As Image = Bitmap.FromStream(responseStream)
 
-                PictureBox1.Image = faviconimage
-                PictureBox2.Visible = False
-                PictureBox1.Visible = True
+                    PictureBox1.Image = faviconimage
+                    PictureBox2.Visible = False
+                    PictureBox1.Visible = True
+                End Using
 
             End If
 
@@ -682,42 +688,42 @@ Public Class Form1
             ' nowhere.
             If SearchSite.TextBox1.Text = "YouTube" Then
 
-                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://www.youtube.com/results?search_query=" & TextBox1.Text & "&search_type=&aq=-1&oq=")
+                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://www.youtube.com/results?search_query=" & WebUtility.UrlEncode(TextBox1.Text) & "&search_type=&aq=-1&oq=")
 
             ElseIf SearchSite.TextBox1.Text = "Google" Then
 
 
-                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & TextBox1.Text & "&btnG=Google+Search")
+                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://www.google.com/search?hl=en&q=" & WebUtility.UrlEncode(TextBox1.Text) & "&btnG=Google+Search")
 
             ElseIf SearchSite.TextBox1.Text = "Yahoo" Then
 
-                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://search.yahoo.com/search?p=" & TextBox1.Text & "&btnY=Yahoo+Search")
+                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://search.yahoo.com/search?p=" & WebUtility.UrlEncode(TextBox1.Text) & "&btnY=Yahoo+Search")
 
             ElseIf SearchSite.TextBox1.Text = "Bing" Then
 
-                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://www.bing.com/search?q=" & TextBox1.Text & "&qs=ds&form=QBRE&filt=all")
+                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://www.bing.com/search?q=" & WebUtility.UrlEncode(TextBox1.Text) & "&qs=ds&form=QBRE&filt=all")
 
             ElseIf SearchSite.TextBox1.Text = "Aol" Then
 
-                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://search.aol.com/aol/search?s_it=searchbox.webhome&v_t=na&q=" & TextBox1.Text)
+                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://search.aol.com/aol/search?s_it=searchbox.webhome&v_t=na&q=" & WebUtility.UrlEncode(TextBox1.Text))
 
             ElseIf SearchSite.TextBox1.Text = "Ebay" Then
 
-                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://www.ebay.com/sch/i.html?_nkw=" + TextBox1.Text + "&_armrs=1&_from=&_ipg=")
+                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://www.ebay.com/sch/i.html?_nkw=" + WebUtility.UrlEncode(TextBox1.Text) + "&_armrs=1&_from=&_ipg=")
 
 
             ElseIf SearchSite.TextBox1.Text = "CNET" Then
 
-                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://download.cnet.com/1770-20_4-0.html?query=" + TextBox1.Text + "&platformSelect=Windows&tag=srch&searchtype=downloads&filterName=platform%3DWindows&filter=platform%3DWindows")
+                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://download.cnet.com/1770-20_4-0.html?query=" + WebUtility.UrlEncode(TextBox1.Text) + "&platformSelect=Windows&tag=srch&searchtype=downloads&filterName=platform%3DWindows&filter=platform%3DWindows")
 
             ElseIf SearchSite.TextBox1.Text = "Pedia" Then
 
-                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://en.wikipedia.org/wiki/Special:Search?search=" + TextBox1.Text)
+                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://en.wikipedia.org/wiki/Special:Search?search=" + WebUtility.UrlEncode(TextBox1.Text))
 
             ElseIf SearchSite.TextBox1.Text = "Ask" Then
 
 
-                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://www.ask.com/web?q=" + TextBox1.Text + "&search=&qsrc=364&o=0&l=dir")
+                CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("http://www.ask.com/web?q=" + WebUtility.UrlEncode(TextBox1.Text) + "&search=&qsrc=364&o=0&l=dir")
 
 
             End If
@@ -918,15 +924,16 @@ Public Class Form1
 
                 Dim request As WebRequest = Net.WebRequest.Create(faviconurl)
 
-                Dim response As HttpWebResponse = request.GetResponse()
+                Using response As HttpWebResponse = request.GetResponse()
 
-                Dim responseStream As Stream = response.GetResponseStream()
+                    Dim responseStream As Stream = response.GetResponseStream()
 
-                Dim faviconimage As Image = Bitmap.FromStream(responseStream)
+                    Dim faviconimage As Image = Bitmap.FromStream(responseStream)
 
-                PictureBox1.Image = faviconimage
-                PictureBox2.Visible = False
-                PictureBox1.Visible = True
+                    PictureBox1.Image = faviconimage
+                    PictureBox2.Visible = False
+                    PictureBox1.Visible = True
+                End Using
             End If
 
 
@@ -951,6 +958,8 @@ Public Class Form1
         ElseIf Settings.RadioButton2.Checked = True Then
             My.Settings.Search.Add(SearchSite.TextBox1.Text)
         ElseIf Settings.RadioButton3.Checked = True Then
+            My.Settings.Search.Add(SearchSite.TextBox1.Text)
+        ElseIf Settings.RadioButton4.Checked = True Or Settings.RadioButton5.Checked = True Or Settings.RadioButton6.Checked = True Or Settings.RadioButton7.Checked = True Or Settings.RadioButton8.Checked = True Or Settings.RadioButton9.Checked = True Then
             My.Settings.Search.Add(SearchSite.TextBox1.Text)
         End If
         If Form1.WindowState = FormWindowState.Maximized Then

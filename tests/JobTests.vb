@@ -94,6 +94,9 @@ Public Class JobTests
                 Raise(browser.TextBox1, "OnKeyDown", New KeyEventArgs(Keys.Enter))
                 WaitFor(Function() browser.TL1.Text = "Done" AndAlso browser.addressTxt.Text <> Site)
                 Assert.Equal("http://www.google.com/search?hl=en&q=cats&btnG=Google+Search", browser.addressTxt.Text)
+                browser.TextBox1.Text = "fish & chips #1"
+                browser.Button9.PerformClick()
+                WaitFor(Function() Engine(browser).Url.AbsoluteUri = "http://www.google.com/search?hl=en&q=fish+%26+chips+%231&btnG=Google+Search")
             End Sub)
     End Sub
 
@@ -224,6 +227,17 @@ Public Class JobTests
                 browser.Button5.PerformClick()
                 WaitFor(Function() Engine(browser).DocumentText = WeldaNor.My.Resources.Blocked)
                 Assert.Equal({Site}, Saved.History.Cast(Of String))
+                ' A blocked page that finishes in a tab that is not selected is blocked too.
+                browser.Button6.PerformClick()
+                WaitFor(Function() browser.addressTxt.Text = "about:blank")
+                browser.TabControl1.SelectedIndex = 0
+                Go(browser, Site)
+                browser.addressTxt.Text = Site & "very-bad-page"
+                browser.Button5.PerformClick()
+                browser.TabControl1.SelectedIndex = 1
+                Dim background = CType(browser.TabControl1.TabPages(0).Controls(0), ExtendedWebBrowser)
+                WaitFor(Function() background.DocumentText = WeldaNor.My.Resources.Blocked)
+                Assert.DoesNotContain(Site & "very-bad-page", Saved.History.Cast(Of String))
             End Sub)
     End Sub
 
