@@ -33,10 +33,8 @@ Public Class BookmarksEdit
 
     'ADD Button
     Private Sub btnAdd_Click(sender As System.Object, e As System.EventArgs) Handles btnAdd.Click
-        Dim Response As New WebBrowser
         Try
-            Dim host As IPHostEntry = New IPHostEntry
-            host = Dns.GetHostEntry(Form1.addressTxt.Text)
+            Dim host As IPHostEntry = Dns.GetHostEntry(Form1.addressTxt.Text)
         Catch ex1 As SocketException
         Finally
             ' Finally runs these additions whether or not the host lookup succeeds.

@@ -9,7 +9,6 @@ Imports System.IO.File
 Imports System.Drawing.Printing
 Imports System.Drawing.Image
 Imports System.Drawing.Bitmap
-Imports SHDocVw
 Imports Microsoft.VisualBasic
 Public Class Form1
     ''' <summary>
@@ -71,7 +70,6 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        Dim web As New WebBrowser
 
         CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Refresh()
 
@@ -95,7 +93,6 @@ Public Class Form1
     End Sub
 
     Private Sub addressTxt_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
-        Dim web As New WebBrowser
         If e.KeyCode = Keys.Enter Then
             Button5.PerformClick()
         End If
@@ -113,11 +110,6 @@ Public Class Form1
 
         Try
             CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate(addressTxt.Text)
-            Dim web As New WebBrowser, trojan
-
-            If (addressTxt.Contains(trojan)) Then
-
-            End If
 
 
         Catch ex As Exception
@@ -316,7 +308,6 @@ Public Class Form1
 
         End If
         Settings.HOME.Text = My.Settings.Homepage
-        Dim newbroweser As New WebBrowser
 
 
         ' The first page is added while no other exists, so SelectedTab is that page and the
@@ -469,7 +460,6 @@ Public Class Form1
 
         Try
             Dim te As New ExtendedWebBrowser
-            Dim xs As New AxSHDocVw.AxWebBrowser
             TabControl1.TabPages.Add("New Page")
             ' int still equals the tab count before this add, which is the index of the new page.
             TabControl1.SelectTab(int)
@@ -514,7 +504,6 @@ Public Class Form1
 
     Private Sub Done(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs)
         Form5.DoneLoading()
-        Dim web As New WebBrowser
         For Each site As String In My.Settings.BlockedSites
             ' Substring match on the full address, so an entry also blocks every address that
             ' merely contains it.
@@ -819,9 +808,6 @@ Public Class Form1
 
     Private Sub Favorites_DropDownItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles tsBtnBookmarks.DropDownItemClicked
         'This opens the URL in the favorites menu when the user clicks it
-        Dim BWOnTabOpen As New ExtendedWebBrowser
-
-        Dim ClickedItem As ToolStripItem = e.ClickedItem
         Select Case e.ClickedItem.Name
 
 
@@ -904,7 +890,6 @@ Public Class Form1
 
         Try
             Dim te As New ExtendedWebBrowser
-            Dim xs As New AxSHDocVw.AxWebBrowser
             TabControl1.TabPages.Add("New Page")
             TabControl1.SelectTab(int)
             te.Dock = DockStyle.Fill
@@ -996,7 +981,6 @@ Public Class Form1
         Return DirectCast(MemberwiseClone(), Form1)
     End Function
     Private Sub addressTxt_KeyDown1(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles addressTxt.KeyDown
-        Dim web As New WebBrowser
         If e.KeyCode = Keys.Enter Then
             Button5.PerformClick()
 
@@ -1031,7 +1015,6 @@ Public Class Form1
         My.Settings.ZoomInteger = "75"
         My.Settings.Save()
         Try
-            Dim Par As Object = Nothing
             Dim oWeb As Object = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).ActiveXInstance
             'This gets the instance of the web browser control
             oWeb.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 75, IntPtr.Zero)
@@ -1045,7 +1028,6 @@ Public Class Form1
         My.Settings.ZoomInteger = "25"
         My.Settings.Save()
         Try
-            Dim Par As Object = Nothing
             Dim oWeb As Object = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).ActiveXInstance
             'This gets the instance of the web browser control
             oWeb.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 25, IntPtr.Zero)
@@ -1059,7 +1041,6 @@ Public Class Form1
         My.Settings.ZoomInteger = "50"
         My.Settings.Save()
         Try
-            Dim Par As Object = Nothing
             Dim oWeb As Object = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).ActiveXInstance
             'This gets the instance of the web browser control
             oWeb.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 50, IntPtr.Zero)
@@ -1073,7 +1054,6 @@ Public Class Form1
         My.Settings.ZoomInteger = "100"
         My.Settings.Save()
         Try
-            Dim Par As Object = Nothing
             Dim oWeb As Object = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).ActiveXInstance
             'This gets the instance of the web browser control
             oWeb.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 100, IntPtr.Zero)
@@ -1087,7 +1067,6 @@ Public Class Form1
         My.Settings.ZoomInteger = "200"
         My.Settings.Save()
         Try
-            Dim Par As Object = Nothing
             Dim oWeb As Object = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).ActiveXInstance
             'This gets the instance of the web browser control
             oWeb.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 200, IntPtr.Zero)
@@ -1101,7 +1080,6 @@ Public Class Form1
         My.Settings.ZoomInteger = "300"
         My.Settings.Save()
         Try
-            Dim Par As Object = Nothing
             Dim oWeb As Object = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).ActiveXInstance
             'This gets the instance of the web browser control
             oWeb.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 300, IntPtr.Zero)
@@ -1115,7 +1093,6 @@ Public Class Form1
         My.Settings.ZoomInteger = "400"
         My.Settings.Save()
         Try
-            Dim Par As Object = Nothing
             Dim oWeb As Object = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).ActiveXInstance
             'This gets the instance of the web browser control
             oWeb.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 400, IntPtr.Zero)
@@ -1132,7 +1109,6 @@ Public Class Form1
         My.Settings.ZoomInteger = "125"
         My.Settings.Save()
         Try
-            Dim Par As Object = Nothing
             Dim oWeb As Object = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).ActiveXInstance
             'This gets the instance of the web browser control
             oWeb.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 125, IntPtr.Zero)
@@ -1146,7 +1122,6 @@ Public Class Form1
         My.Settings.ZoomInteger = "150"
         My.Settings.Save()
         Try
-            Dim Par As Object = Nothing
             Dim oWeb As Object = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).ActiveXInstance
             'This gets the instance of the web browser control
             oWeb.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 150, IntPtr.Zero)
@@ -1160,7 +1135,6 @@ Public Class Form1
         My.Settings.ZoomInteger = "175"
         My.Settings.Save()
         Try
-            Dim Par As Object = Nothing
             Dim oWeb As Object = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).ActiveXInstance
             'This gets the instance of the web browser control
             oWeb.ExecWB(Exec.OLECMDID_OPTICAL_ZOOM, ExecOpt.OLECMDEXECOPT_PROMPTUSER, 175, IntPtr.Zero)
