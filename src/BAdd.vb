@@ -18,8 +18,8 @@ Public Class BAdd
            TextBox1.Text.StartsWith("/") = False Then
 
                 ' The entry goes to both the settings list box and the saved BlockedSites.
-                Settings.ListBox1.Items.Add(TextBox1.Text.ToString())
-                My.Settings.BlockedSites.Add(TextBox1.Text.ToString())
+                Settings.ListBox1.Items.Add(TextBox1.Text)
+                My.Settings.BlockedSites.Add(TextBox1.Text)
                 Me.Close()
 
             End If

@@ -174,7 +174,7 @@ Public Class Form1
 
             End If
 
-            My.Settings.SL = New Point(Location.X, Location.Y)
+            My.Settings.SL = Location
             ' Height and Width are stored swapped, so a 1429 by 748 window is saved as Size(748,
             ' 1429). The restore in Form1_Load swaps them back, so both sides must change
             ' together.
@@ -367,14 +367,14 @@ Public Class Form1
 
         ElseIf SearchSite.TextBox4.Text = "0" And Settings.CheckBox1.Checked = True Then
 
-            Me.Location = New Point(My.Settings.SL.X, My.Settings.SL.Y)
+            Me.Location = My.Settings.SL
             ' Undoes the swap made when saving: SL2.Height holds the old width and SL2.Width the
             ' old height, so Size(748, 1429) becomes 1429 by 748 again.
             Me.Size = New Size(My.Settings.SL2.Height, My.Settings.SL2.Width)
 
         End If
         If SearchSite.TextBox3.Text = "1" Then
-            Me.Location = New Point(My.Settings.SL.X, My.Settings.SL.Y)
+            Me.Location = My.Settings.SL
             Me.Size = New Size(My.Settings.SL2.Height, My.Settings.SL2.Width)
 
         End If
@@ -522,7 +522,7 @@ Public Class Form1
         Next
         Try
 
-            TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).DocumentTitle.ToString()
+            TabControl1.SelectedTab.Text = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).DocumentTitle
             addressTxt.Text = CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Url.ToString()
 
             TPB1.Style = System.Windows.Forms.ProgressBarStyle.Blocks
@@ -587,9 +587,9 @@ Public Class Form1
 
                 Form6.Show()
 
-                Form6.Label1.Text = e.Url.ToString
-                Form6.SaveFileDialog1.Filter = file.ToString + " files|" + file.ToString
-                My.Settings.CurrentFile = file.ToString
+                Form6.Label1.Text = e.Url
+                Form6.SaveFileDialog1.Filter = file + " files|" + file
+                My.Settings.CurrentFile = file
 
             End If
 
@@ -954,7 +954,7 @@ Public Class Form1
 
         End If
 
-        My.Settings.SL = New Point(Form1.Location.X, Form1.Location.Y)
+        My.Settings.SL = Form1.Location
         My.Settings.SL2 = New Size(Form1.Height, Form1.Width)
         If Form1.WindowState = FormWindowState.Maximized And SearchSite.TextBox3.Text = "01" Then
 
