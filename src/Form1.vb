@@ -12,10 +12,10 @@ Imports System.Drawing.Bitmap
 Imports Microsoft.VisualBasic
 Public Class Form1
     ''' <summary>
-    ''' Holds the number of open tabs. New tabs are appended at index Count, so SelectTab(int) lands
-    ''' on the page just added only while int equals the tab count before the add.
+    ''' Holds the number of open tabs. New tabs are appended at index Count, so SelectTab(tabCount) lands
+    ''' on the page just added only while tabCount still counts the tabs before the add.
     ''' </summary>
-    Dim int As Integer = 0
+    Dim tabCount As Integer = 0
     ''' <summary>
     ''' Field initializers read the settings once, when the form is built. Settings changed later in
     ''' the session are not seen by Form1_Load or Button8.
@@ -321,7 +321,7 @@ Public Class Form1
         AddHandler te.NavigatingExtended, AddressOf Loading
         AddHandler te.DocumentCompleted, AddressOf Done
         AddHandler te.NewWindowExtended, AddressOf NewWind
-        int += 1
+        tabCount += 1
 
         CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate(SearchSite.HOME.Text)
         ' Runs once the first tab exists, so the saved zoom is applied to it; the stored
@@ -398,9 +398,9 @@ Public Class Form1
 
                 Me.Text = "VelreTec's Web Browser" & " (" & CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Url.ToString() & ")"
 
-                ' Keeps int equal to the tab count after a removal. New-tab code relies on this to
+                ' Keeps tabCount equal to the number of tabs after a removal. New-tab code relies on this to
                 ' select the page it adds.
-                int -= 1
+                tabCount -= 1
 
             End If
             Dim uri As Uri
@@ -461,15 +461,15 @@ Public Class Form1
         Try
             Dim te As New ExtendedWebBrowser
             TabControl1.TabPages.Add("New Page")
-            ' int still equals the tab count before this add, which is the index of the new page.
-            TabControl1.SelectTab(int)
+            ' tabCount still counts the tabs before this add, which is the index of the new page.
+            TabControl1.SelectTab(tabCount)
             te.Dock = DockStyle.Fill
             TabControl1.SelectedTab.Controls.Add(te)
             AddHandler te.NavigatingExtended, AddressOf Loading
             AddHandler te.DocumentCompleted, AddressOf Done
             AddHandler te.NewWindowExtended, AddressOf NewWind
 
-            int += 1
+            tabCount += 1
             CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate(e.Url)
 
             Dim uri As Uri
@@ -891,13 +891,13 @@ Public Class Form1
         Try
             Dim te As New ExtendedWebBrowser
             TabControl1.TabPages.Add("New Page")
-            TabControl1.SelectTab(int)
+            TabControl1.SelectTab(tabCount)
             te.Dock = DockStyle.Fill
             TabControl1.SelectedTab.Controls.Add(te)
             AddHandler te.NavigatingExtended, AddressOf Loading
             AddHandler te.DocumentCompleted, AddressOf Done
             AddHandler te.NewWindowExtended, AddressOf NewWind
-            int += 1
+            tabCount += 1
             CType(TabControl1.SelectedTab.Controls(0), ExtendedWebBrowser).Navigate("about:blank")
 
 
