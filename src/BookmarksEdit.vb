@@ -52,7 +52,7 @@ Public Class BookmarksEdit
     End Sub
 
 
-    Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles AddCustom.Click
+    Private Sub AddCustom_Click(sender As System.Object, e As System.EventArgs) Handles AddCustom.Click
         Add.Show()
     End Sub
 
